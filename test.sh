@@ -1,0 +1,14 @@
+#!/bin/bash
+# Builds every part and runs all the tests under Mono, starting the SQL Server stand-in and Xvfb when absent.
+set -e
+root=$(cd "$(dirname "$0")" && pwd)
+dotnet build "$root/Archiver.sln" -nologo -v q
+"$root/run.sh" SqlServer
+export MONO_IOMAP=all
+export NTLM_USER_FILE=${NTLM_USER_FILE:-$root/stubs/SqlServer/ntlm_user.txt}
+if [ -z "$DISPLAY" ]; then
+  export DISPLAY=:99
+  pgrep -x Xvfb >/dev/null || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & sleep 1; }
+fi
+runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
+mono "$runner" "$root/tests/ArchiverTests/bin/Debug/net48/ArchiverTests.dll" -noshadow "$@"
