@@ -44,6 +44,7 @@ Public Module TestHost
 
     ''' <summary>Runs a form's message loop on its own STA thread until the form closes (at most two minutes).</summary>
     Public Sub RunForm(form As Form)
+        SqlConnection.ClearAllPools() ' each program starts with no pooled connections, as its own process would
         Dim failure As Exception = Nothing
         Dim ui As New Threading.Thread(Sub()
                                            Try
