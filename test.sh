@@ -10,5 +10,10 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   pgrep -x Xvfb >/dev/null || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & sleep 1; }
 fi
+# The tests set their own registry values; the user's are put back afterwards.
+key=/etc/mono/registry/LocalMachine/software/lansavik/amv3
+saved=$(mktemp -d)
+[ -d "$key" ] && cp -a "$key/." "$saved/"
+trap 'rm -rf "$key"; if [ -n "$(ls -A "$saved")" ]; then mkdir -p "$key" && cp -a "$saved/." "$key/"; fi; rm -rf "$saved"' EXIT
 runner=${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe
 mono "$runner" "$root/tests/ArchiverTests/bin/Debug/net48/ArchiverTests.dll" -noshadow "$@"

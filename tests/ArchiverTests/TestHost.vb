@@ -14,6 +14,30 @@ Public Module TestHost
         End Using
     End Function
 
+    ''' <summary>Runs a statement on the stand-in with @p0, @p1, ... as its values.</summary>
+    Public Sub Execute(sql As String, database As String, ParamArray values As Object())
+        Using connection As New SqlConnection("Data Source=.\SQLEXPRESS;Initial Catalog=" & database & ";Integrated Security=True")
+            Dim command As New SqlCommand(sql, connection)
+            For i As Integer = 0 To values.Length - 1
+                command.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            connection.Open()
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    ''' <summary>A new JOBS_SCHEDULED row in AMDBv3 with the columns a job needs; returns its name.</summary>
+    Public Function AddJob(sources As String, destinations As String, archiveRoot As String, migrateType As Integer) As String
+        EnsureInstalled()
+        Dim name As String = "Job " & Guid.NewGuid.ToString("N")
+        Execute("INSERT INTO JOBS_SCHEDULED (Job_Name, Job_Sources, Job_Destinations, Job_ArchiveLocation, Control_ArchiveDays, Control_ArchiveMonths, " &
+                "Control_ArchiveYears, Control_UseModified, Control_MigrateType, Control_DeleteEmpty, Control_Utilization, Control_Archivetext, Control_Schedule_Type, " &
+                "Control_Schedule_Time, Control_Job_Type, Control_TestRun, Control_ArchiveNoExten, Stats_LastRunResult, Control_BESecurity) " &
+                "VALUES (@p0, @p1, @p2, @p3, 0, 6, 0, 0, @p4, 1, 0, N'Archived', 0, @p5, 0, 0, 0, 0, 1)", "AMDBv3",
+                name, sources, destinations, archiveRoot, migrateType, Now)
+        Return name
+    End Function
+
     Public Function Attached(database As String) As Boolean
         Return Query("SELECT name FROM sys.databases WHERE name = N'" & database & "'").Rows.Count = 1
     End Function
@@ -41,6 +65,35 @@ Public Module TestHost
         Directory.CreateDirectory(folder)
         Return folder
     End Function
+
+    ''' <summary>Shows a form on its own STA thread, as the program would, and returns once it is up.</summary>
+    Public Function ShowForm(form As Form) As Threading.Thread
+        SqlConnection.ClearAllPools()
+        Dim ui As New Threading.Thread(Sub() Application.Run(form))
+        ui.SetApartmentState(Threading.ApartmentState.STA)
+        ui.Start()
+        Dim deadline As Date = Now.AddSeconds(30)
+        Do Until (form.IsHandleCreated AndAlso form.Visible) OrElse Now > deadline
+            Threading.Thread.Sleep(100)
+        Loop
+        Return ui
+    End Function
+
+    ''' <summary>Waits until the condition holds (at most a minute).</summary>
+    Public Sub WaitFor(condition As Func(Of Boolean))
+        Dim deadline As Date = Now.AddMinutes(1)
+        Do Until condition() OrElse Now > deadline
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.True(condition())
+    End Sub
+
+    ''' <summary>Writes a file with the given text and last-write time.</summary>
+    Public Sub WriteFile(fileName As String, text As String, Optional written As Date = #1/1/2020#)
+        Directory.CreateDirectory(Path.GetDirectoryName(fileName))
+        File.WriteAllText(fileName, text)
+        File.SetLastWriteTime(fileName, written)
+    End Sub
 
     ''' <summary>Runs a form's message loop on its own STA thread until the form closes (at most two minutes).</summary>
     Public Sub RunForm(form As Form)
