@@ -1,6 +1,6 @@
 ' Stand-in for the local SQL Server Express instance: one T-SQL batch, parsed and then run against the
 ' Catalog. It knows the statements that the programs and their typed table adapters send: SELECT, INSERT,
-' UPDATE, DELETE, IF [NOT] EXISTS (...) ... [ELSE ...], EXEC of sp_attach_db / sp_detach_db /
+' UPDATE, DELETE, IF [NOT] EXISTS (...) ..., EXEC of sp_attach_db / sp_detach_db /
 ' sp_addsrvrolemember, CREATE LOGIN ... FROM WINDOWS, ALTER DATABASE ... SET SINGLE_USER|MULTI_USER,
 ' DROP SCHEMA and DROP USER.
 Friend Class SqlBatch
@@ -44,12 +44,6 @@ Friend Class SqlBatch
             Dim c As Char = text(i)
             If Char.IsWhiteSpace(c) Then
                 i += 1
-            ElseIf text.Substring(i).StartsWith("--") Then
-                i = text.IndexOf(ChrW(10), i)
-                If i < 0 Then i = text.Length
-            ElseIf text.Substring(i).StartsWith("/*") Then
-                i = text.IndexOf("*/", i + 2)
-                i = If(i < 0, text.Length, i + 2)
             ElseIf c = "["c OrElse c = """"c Then
                 Dim closing As Char = If(c = "["c, "]"c, """"c)
                 i = Quoted(text, i + 1, closing, "i"c)
@@ -182,7 +176,6 @@ Friend Class SqlBatch
     End Function
 
     Private Function ParseSelect() As Func(Of StatementResult)
-        If Accept("TOP") Then pos += 1
         Dim items As New List(Of Func(Of DataRow, Object))
         Dim names As New List(Of String)
         Dim star As Boolean = Accept("*")
@@ -314,12 +307,7 @@ Friend Class SqlBatch
     Private Function ParseIf() As Func(Of StatementResult)
         Dim condition As Func(Of DataRow, Object) = ParseExpression()
         Dim thenPart As Func(Of StatementResult) = ParseStatement()
-        Accept(";")
-        Dim elsePart As Func(Of StatementResult) = If(Accept("ELSE"), ParseStatement(), Nothing)
-        Return Function()
-                   If True.Equals(condition(Nothing)) Then Return thenPart()
-                   Return If(elsePart Is Nothing, Nothing, elsePart())
-               End Function
+        Return Function() If(True.Equals(condition(Nothing)), thenPart(), Nothing)
     End Function
 
     Private Function ParseExec() As Func(Of StatementResult)
@@ -327,7 +315,7 @@ Friend Class SqlBatch
         Dim procedure As String = parts(parts.Count - 1)
         Dim named As New Dictionary(Of String, Func(Of DataRow, Object))(StringComparer.OrdinalIgnoreCase)
         Dim positional As New List(Of Func(Of DataRow, Object))
-        Do While Peek().Kind <> "e"c AndAlso Not IsAt(";") AndAlso Not IsAt("ELSE")
+        Do While Peek().Kind <> "e"c AndAlso Not IsAt(";")
             If Peek().Kind = "v"c AndAlso IsAt("=", 1) Then
                 Dim parameter As String = Peek().Text
                 pos += 2
@@ -449,7 +437,7 @@ Friend Class SqlBatch
             Expect(")")
             Return Function(row) query().Rows.Count > 0
         End If
-        Dim left As Func(Of DataRow, Object) = ParseUnary()
+        Dim left As Func(Of DataRow, Object) = ParsePrimary()
         If Accept("IS") Then
             Dim negate As Boolean = Accept("NOT")
             Expect("NULL")
@@ -458,7 +446,7 @@ Friend Class SqlBatch
         Dim op As String = Peek().Text
         If Peek().Kind = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(op) Then
             pos += 1
-            Dim right As Func(Of DataRow, Object) = ParseUnary()
+            Dim right As Func(Of DataRow, Object) = ParsePrimary()
             Return Function(row) As Object
                        Dim order As Integer? = Compare(left(row), right(row))
                        If Not order.HasValue Then Return Nothing
@@ -471,14 +459,6 @@ Friend Class SqlBatch
                    End Function
         End If
         Return left
-    End Function
-
-    Private Function ParseUnary() As Func(Of DataRow, Object)
-        If Accept("-") Then
-            Dim inner As Func(Of DataRow, Object) = ParseUnary()
-            Return Function(row) If(IsNull(inner(row)), Nothing, -CDec(inner(row)))
-        End If
-        Return ParsePrimary()
     End Function
 
     Private Function ParsePrimary() As Func(Of DataRow, Object)
@@ -532,8 +512,6 @@ Friend Class SqlBatch
 
     Private Shared Function Coerce(value As Object, type As Type) As Object
         If IsNull(value) Then Return DBNull.Value
-        If type Is GetType(Boolean) AndAlso TypeOf value Is String Then Return CStr(value) = "1" OrElse CStr(value).Equals("true", StringComparison.OrdinalIgnoreCase)
-        If type Is GetType(Guid) AndAlso Not TypeOf value Is Guid Then Return New Guid(CStr(value))
         Return Convert.ChangeType(value, type, Globalization.CultureInfo.InvariantCulture)
     End Function
 

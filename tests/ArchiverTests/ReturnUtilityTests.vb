@@ -34,7 +34,7 @@ Public Class ReturnUtilityTests
                         jobs.SelectedIndex = jobs.Items.Cast(Of DataRowView).ToList.FindIndex(Function(r) CStr(r("Job_Name")) = job)
                         CType(form.Controls("btn_start"), Button).PerformClick()
                     End Sub)
-        WaitFor(Function() Directory.Exists(instloc & "/Logs/Returns") AndAlso Log().Contains("Job Complete"))
+        WaitFor(Function() Directory.Exists(instloc & "/Logs/Returns") AndAlso Directory.GetFiles(instloc & "/Logs/Returns").Any(Function(f) File.ReadAllText(f).Contains("Job Complete")))
         form.Invoke(Sub() form.Close())
 
         Assert.Equal("a", File.ReadAllText(live & "/a.txt"))
