@@ -8,7 +8,8 @@ export MONO_IOMAP=all
 export NTLM_USER_FILE=${NTLM_USER_FILE:-$root/stubs/SqlServer/ntlm_user.txt}
 if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
-  pgrep -x Xvfb >/dev/null || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & sleep 1; }
+  [ -S /tmp/.X11-unix/X99 ] || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & }
+  for i in $(seq 50); do [ -S /tmp/.X11-unix/X99 ] && break; sleep 0.2; done
 fi
 # The tests set their own registry values; the user's are put back afterwards.
 key=/etc/mono/registry/LocalMachine/software/lansavik/amv3
