@@ -25,8 +25,11 @@ fi
 
 if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
-  [ -S /tmp/.X11-unix/X99 ] || { Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 & }
-  for i in $(seq 50); do [ -S /tmp/.X11-unix/X99 ] && break; sleep 0.2; done
+  # A socket file left by an Xvfb that has gone is no display: only a server listening on it counts.
+  if ! grep -q '@/tmp/.X11-unix/X99$' /proc/net/unix; then
+    Xvfb :99 -screen 0 1024x768x24 >/dev/null 2>&1 &
+    for i in $(seq 100); do grep -q '@/tmp/.X11-unix/X99$' /proc/net/unix && break; sleep 0.1; done
+  fi
 fi
 
 case "$1" in
