@@ -2,7 +2,7 @@ Public Class DBUninstallTests
     <Fact>
     Public Sub DetachesBothDatabasesAndKeepsTheirFiles()
         EnsureInstalled()
-        Dim files As List(Of String) = Query("SELECT physical_name FROM sys.databases").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToList
+        Dim files As List(Of String) = Query("SELECT physical_name FROM sys.databases", "master").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToList
         Dim form As New DBUninstall.Form1
         RunForm(form)
         Dim deadline As Date = Now.AddSeconds(30)
@@ -17,9 +17,7 @@ Public Class DBUninstallTests
 
     <Fact>
     Public Sub ShowsTheErrorBoxWhenADatabaseCannotBeOpened()
-        For Each database As String In {"AMDBv3", "AMDBv3REPORTING"}
-            If Attached(database) Then Query("EXEC sp_detach_db @dbname = N'" & database & "'")
-        Next
+        DetachDatabases()
         Dim form As New DBUninstall.Form1
         Dim closer As Task = Task.Run(Sub() CloseMessageBox("Database Uninstall Error"))
         RunForm(form)

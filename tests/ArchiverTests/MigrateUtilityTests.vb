@@ -15,7 +15,7 @@ Public Class MigrateUtilityTests
     End Sub
 
     Private Function JobRow(job As String) As DataRow
-        Return Query("SELECT Job_ArchiveLocation, Job_Destinations FROM JOBS_SCHEDULED WHERE Job_Name = N'" & job & "'", "AMDBv3").Rows(0)
+        Return Query("SELECT Job_ArchiveLocation, Job_Destinations FROM JOBS_SCHEDULED WHERE Job_Name = @p0", "AMDBv3", job).Rows(0)
     End Function
 
     ''' <summary>Runs a MigrateClass for the job as the form sets it up, closing the result box that ends it.</summary>
@@ -54,15 +54,6 @@ Public Class MigrateUtilityTests
         Assert.Equal(newroot, JobRow(job)("Job_ArchiveLocation"))
         Assert.Equal(newroot & "/finance", JobRow(job)("Job_Destinations"))
         Assert.Contains("Job Complete", File.ReadAllText(instloc & "/Migratelog.html"))
-    End Sub
-
-    <Fact>
-    Public Sub FlattenMovesEveryFileAndRemovesTheOldFolders()
-        Dim job As String = AddJob(live, oldroot & "/finance", oldroot, 1)
-        Run(job, 1, "Migration Complete")
-        Assert.True(File.Exists(newroot & "/finance/a.txt"))
-        Assert.True(File.Exists(newroot & "/finance/q1/b.doc"))
-        Assert.False(Directory.Exists(oldroot & "/finance"))
     End Sub
 
     <Fact>

@@ -5,11 +5,11 @@
 Public Module TestHost
     Public Const AmvKey As String = "HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3"
 
-    ''' <summary>Runs a query on the stand-in; master unless a database is given.</summary>
-    Public Function Query(sql As String, Optional database As String = "master") As DataTable
+    ''' <summary>Runs a query on the stand-in with @p0, @p1, ... as its values.</summary>
+    Public Function Query(sql As String, database As String, ParamArray values As Object()) As DataTable
         Using connection As New SqlConnection("Data Source=.\SQLEXPRESS;Initial Catalog=" & database & ";Integrated Security=True")
             Dim table As New DataTable
-            Call New SqlDataAdapter(sql, connection).Fill(table)
+            Call New SqlDataAdapter(Command(sql, connection, values)).Fill(table)
             Return table
         End Using
     End Function
@@ -17,14 +17,19 @@ Public Module TestHost
     ''' <summary>Runs a statement on the stand-in with @p0, @p1, ... as its values.</summary>
     Public Sub Execute(sql As String, database As String, ParamArray values As Object())
         Using connection As New SqlConnection("Data Source=.\SQLEXPRESS;Initial Catalog=" & database & ";Integrated Security=True")
-            Dim command As New SqlCommand(sql, connection)
-            For i As Integer = 0 To values.Length - 1
-                command.Parameters.AddWithValue("@p" & i, values(i))
-            Next
+            Dim statement As SqlCommand = Command(sql, connection, values)
             connection.Open()
-            command.ExecuteNonQuery()
+            statement.ExecuteNonQuery()
         End Using
     End Sub
+
+    Private Function Command(sql As String, connection As SqlConnection, values As Object()) As SqlCommand
+        Dim result As New SqlCommand(sql, connection)
+        For i As Integer = 0 To values.Length - 1
+            result.Parameters.AddWithValue("@p" & i, values(i))
+        Next
+        Return result
+    End Function
 
     ''' <summary>A new JOBS_SCHEDULED row in AMDBv3 with the columns a job needs; returns its name.</summary>
     Public Function AddJob(sources As String, destinations As String, archiveRoot As String, migrateType As Integer) As String
@@ -39,8 +44,14 @@ Public Module TestHost
     End Function
 
     Public Function Attached(database As String) As Boolean
-        Return Query("SELECT name FROM sys.databases WHERE name = N'" & database & "'").Rows.Count = 1
+        Return Query("SELECT name FROM sys.databases WHERE name = @p0", "master", database).Rows.Count = 1
     End Function
+
+    Public Sub DetachDatabases()
+        For Each database As String In {"AMDBv3", "AMDBv3REPORTING"}
+            If Attached(database) Then Execute("EXEC sp_detach_db @dbname = @p0", "master", database)
+        Next
+    End Sub
 
     ''' <summary>A fresh install folder holding the shipped database files, set as INSTLOC.</summary>
     Public Function NewInstallFolder() As String
