@@ -1,7 +1,7 @@
 ' Stand-in for the local SQL Server Express instance: one T-SQL batch, parsed and then run against the
 ' Catalog. It knows the statements that the programs and their typed table adapters send: SELECT, INSERT,
-' UPDATE, DELETE, IF [NOT] EXISTS (...) ..., EXEC of sp_attach_db / sp_detach_db /
-' sp_addsrvrolemember, CREATE LOGIN ... FROM WINDOWS, ALTER DATABASE ... SET SINGLE_USER|MULTI_USER,
+' UPDATE, DELETE, IF EXISTS (...) ..., EXEC of sp_attach_db / sp_detach_db /
+' sp_addsrvrolemember, CREATE LOGIN ... FROM WINDOWS, ALTER DATABASE ... SET SINGLE_USER,
 ' DROP SCHEMA and DROP USER.
 Friend Class SqlBatch
     Private Class Token
@@ -44,16 +44,15 @@ Friend Class SqlBatch
             Dim c As Char = text(i)
             If Char.IsWhiteSpace(c) Then
                 i += 1
-            ElseIf c = "["c OrElse c = """"c Then
-                Dim closing As Char = If(c = "["c, "]"c, """"c)
-                i = Quoted(text, i + 1, closing, "i"c)
+            ElseIf c = "["c Then
+                i = Quoted(text, i + 1, "]"c, "i"c)
             ElseIf c = "'"c Then
                 i = Quoted(text, i + 1, "'"c, "s"c)
             ElseIf (c = "N"c OrElse c = "n"c) AndAlso i + 1 < text.Length AndAlso text(i + 1) = "'"c Then
                 i = Quoted(text, i + 2, "'"c, "s"c)
             ElseIf Char.IsDigit(c) Then
                 Dim start As Integer = i
-                Do While i < text.Length AndAlso (Char.IsDigit(text(i)) OrElse text(i) = "."c)
+                Do While i < text.Length AndAlso Char.IsDigit(text(i))
                     i += 1
                 Loop
                 Add("n"c, text.Substring(start, i - start))
@@ -64,9 +63,6 @@ Friend Class SqlBatch
                     i += 1
                 Loop
                 Add(If(c = "@"c, "v"c, "w"c), text.Substring(start, i - start))
-            ElseIf i + 1 < text.Length AndAlso {"<>", "!=", "<=", ">="}.Contains(text.Substring(i, 2)) Then
-                Add("o"c, text.Substring(i, 2))
-                i += 2
             Else
                 Add("o"c, c.ToString)
                 i += 1
@@ -184,19 +180,17 @@ Friend Class SqlBatch
                 Dim start As Integer = pos
                 items.Add(ParseExpression())
                 Dim columnName As String = If(pos = start + 1 AndAlso tokens(start).Kind <> "s"c AndAlso tokens(start).Kind <> "n"c AndAlso tokens(start).Kind <> "v"c, tokens(start).Text, "")
-                If Accept("AS") OrElse Peek().Kind = "i"c Then columnName = Name()
                 names.Add(columnName)
             Loop While Accept(",")
         End If
-        Dim source As Func(Of DataTable) = Nothing
-        If Accept("FROM") Then source = ParseTableName()
+        Expect("FROM")
+        Dim source As Func(Of DataTable) = ParseTableName()
         Dim condition As Func(Of DataRow, Object) = ParseWhere()
         Return Function()
                    Dim result As New StatementResult With {.Columns = New List(Of DataColumn)}
-                   Dim table As DataTable = If(source Is Nothing, Nothing, source())
-                   Dim rows As List(Of DataRow) = If(table Is Nothing, New List(Of DataRow) From {Nothing}, Matching(table, condition))
+                   Dim table As DataTable = source()
+                   Dim rows As List(Of DataRow) = Matching(table, condition)
                    If star Then
-                       If table Is Nothing Then Throw New SqlError(263, "Must specify table to select from.")
                        For Each column As DataColumn In table.Columns
                            result.Columns.Add(New DataColumn(column.ColumnName, column.DataType))
                        Next
@@ -209,7 +203,7 @@ Friend Class SqlBatch
                        Next
                        For i As Integer = 0 To items.Count - 1
                            Dim type As Type = GetType(String)
-                           If table IsNot Nothing AndAlso table.Columns.Contains(names(i)) Then
+                           If table.Columns.Contains(names(i)) Then
                                type = table.Columns(names(i)).DataType
                            Else
                                Dim sample As Object = result.Rows.Select(Function(values) values(i)).FirstOrDefault(Function(value) value IsNot Nothing AndAlso value IsNot DBNull.Value)
@@ -369,14 +363,13 @@ Friend Class SqlBatch
         Expect("DATABASE")
         Dim database As String = Name()
         Expect("SET")
-        Dim access As String = Name().ToUpperInvariant
-        If access <> "SINGLE_USER" AndAlso access <> "MULTI_USER" Then Throw SyntaxError()
+        Expect("SINGLE_USER")
         If Accept("WITH") Then
             Expect("ROLLBACK")
             Expect("IMMEDIATE")
         End If
         Return Function()
-                   catalog.SetUserAccess(database, access)
+                   catalog.SetUserAccess(database, "SINGLE_USER")
                    Return New StatementResult
                End Function
     End Function
@@ -404,29 +397,12 @@ Friend Class SqlBatch
     ' ---- expressions: Func(Of DataRow, Object); a condition gives True, False or Nothing (unknown) ----
 
     Private Function ParseExpression() As Func(Of DataRow, Object)
-        Dim left As Func(Of DataRow, Object) = ParseAnd()
-        Do While Accept("OR")
-            Dim a As Func(Of DataRow, Object) = left, b As Func(Of DataRow, Object) = ParseAnd()
-            left = Function(row) True.Equals(a(row)) OrElse True.Equals(b(row))
-        Loop
-        Return left
-    End Function
-
-    Private Function ParseAnd() As Func(Of DataRow, Object)
-        Dim left As Func(Of DataRow, Object) = ParseNot()
+        Dim left As Func(Of DataRow, Object) = ParsePredicate()
         Do While Accept("AND")
-            Dim a As Func(Of DataRow, Object) = left, b As Func(Of DataRow, Object) = ParseNot()
+            Dim a As Func(Of DataRow, Object) = left, b As Func(Of DataRow, Object) = ParsePredicate()
             left = Function(row) True.Equals(a(row)) AndAlso True.Equals(b(row))
         Loop
         Return left
-    End Function
-
-    Private Function ParseNot() As Func(Of DataRow, Object)
-        If Accept("NOT") Then
-            Dim inner As Func(Of DataRow, Object) = ParseNot()
-            Return Function(row) False.Equals(inner(row))
-        End If
-        Return ParsePredicate()
     End Function
 
     Private Function ParsePredicate() As Func(Of DataRow, Object)
@@ -438,24 +414,12 @@ Friend Class SqlBatch
             Return Function(row) query().Rows.Count > 0
         End If
         Dim left As Func(Of DataRow, Object) = ParsePrimary()
-        If Accept("IS") Then
-            Dim negate As Boolean = Accept("NOT")
-            Expect("NULL")
-            Return Function(row) IsNull(left(row)) Xor negate
-        End If
-        Dim op As String = Peek().Text
-        If Peek().Kind = "o"c AndAlso {"=", "<>", "!=", "<", ">", "<=", ">="}.Contains(op) Then
-            pos += 1
+        If Accept("=") Then
             Dim right As Func(Of DataRow, Object) = ParsePrimary()
             Return Function(row) As Object
                        Dim order As Integer? = Compare(left(row), right(row))
                        If Not order.HasValue Then Return Nothing
-                       Select Case op
-                           Case "=" : Return order = 0
-                           Case "<", ">=" : Return (order < 0) Xor (op = ">=")
-                           Case ">", "<=" : Return (order > 0) Xor (op = "<=")
-                           Case Else : Return order <> 0
-                       End Select
+                       Return order = 0
                    End Function
         End If
         Return left
@@ -474,8 +438,8 @@ Friend Class SqlBatch
                 Return Function(row) t.Text
             Case "n"c
                 pos += 1
-                Dim number As Object = If(t.Text.Contains("."), CObj(Decimal.Parse(t.Text, Globalization.CultureInfo.InvariantCulture)), CObj(Long.Parse(t.Text)))
-                If TypeOf number Is Long AndAlso CLng(number) <= Integer.MaxValue Then number = CInt(number)
+                Dim number As Object = Long.Parse(t.Text)
+                If CLng(number) <= Integer.MaxValue Then number = CInt(number)
                 Return Function(row) number
             Case "v"c
                 pos += 1

@@ -203,7 +203,6 @@ Public Class TdsSession
                 Case TypeCode.Int32, TypeCode.Int16, TypeCode.Byte : w.Byte1(&H26) : w.Byte1(4)
                 Case TypeCode.Boolean : w.Byte1(&H68) : w.Byte1(1)
                 Case TypeCode.DateTime : w.Byte1(&H6F) : w.Byte1(8)
-                Case TypeCode.Double, TypeCode.Single, TypeCode.Decimal : w.Byte1(&H6D) : w.Byte1(8)
                 Case Else : w.Byte1(&HE7) : w.Word(&HFFFF) : w.Bytes(Collation)
             End Select
             w.BVarChar(column.ColumnName)
@@ -227,8 +226,6 @@ Public Class TdsSession
                             Dim d As DateTime = CDate(value)
                             w.Byte1(8) : w.Int(CInt((d.Date - Epoch).TotalDays)) : w.Int(CInt(Math.Round(d.TimeOfDay.Ticks * 300.0 / TimeSpan.TicksPerSecond)))
                         End If
-                    Case TypeCode.Double, TypeCode.Single, TypeCode.Decimal
-                        If isNull Then w.Byte1(0) Else w.Byte1(8) : w.Bytes(BitConverter.GetBytes(CDbl(value)))
                     Case Else
                         If isNull Then
                             w.Bytes(BitConverter.GetBytes(ULong.MaxValue))
@@ -277,7 +274,7 @@ Public Class TdsSession
         Public Function TypedValue() As Object
             Dim typeId As Integer = Byte1()
             Select Case typeId
-                Case &H26, &H68, &H6F, &H6D, &H6E, &H24
+                Case &H26, &H68, &H6F
                     Byte1()
                     Dim length As Integer = Byte1()
                     If length = 0 Then Return Nothing
@@ -291,27 +288,13 @@ Public Class TdsSession
                                 Case Else : Return BitConverter.ToInt64(bytes, 0)
                             End Select
                         Case &H68 : Return bytes(0) <> 0
-                        Case &H6F
+                        Case Else
                             If length = 4 Then Return Epoch.AddDays(BitConverter.ToUInt16(bytes, 0)).AddMinutes(BitConverter.ToUInt16(bytes, 2))
                             Return Epoch.AddDays(BitConverter.ToInt32(bytes, 0)).AddTicks(CLng(BitConverter.ToUInt32(bytes, 4) * (TimeSpan.TicksPerSecond / 300.0)))
-                        Case &H6D : Return If(length = 4, CDbl(BitConverter.ToSingle(bytes, 0)), BitConverter.ToDouble(bytes, 0))
-                        Case &H24 : Return New Guid(bytes)
-                        Case Else : Return BitConverter.ToInt64(bytes, 0) / 10000D
                     End Select
-                Case &H6A, &H6C
-                    Byte1() : Byte1()
-                    Dim scale As Integer = Byte1()
-                    Dim length As Integer = Byte1()
-                    If length = 0 Then Return Nothing
-                    Dim bytes As Byte() = Take(length)
-                    Dim magnitude As Decimal = 0
-                    For i As Integer = length - 1 To 1 Step -1
-                        magnitude = magnitude * 256D + bytes(i)
-                    Next
-                    Return If(bytes(0) = 1, 1, -1) * magnitude / CDec(Math.Pow(10, scale))
-                Case &HE7, &HA7, &HEF, &HAF, &HA5, &HAD
+                Case &HE7
                     Dim maxLength As Integer = Word()
-                    If typeId <> &HA5 AndAlso typeId <> &HAD Then Take(5)
+                    Take(5)
                     Dim bytes As Byte()
                     If maxLength = &HFFFF Then
                         Dim total As Long = BitConverter.ToInt64(Take(8), 0)
@@ -328,11 +311,7 @@ Public Class TdsSession
                         If length = &HFFFF Then Return Nothing
                         bytes = Take(length)
                     End If
-                    Select Case typeId
-                        Case &HE7, &HEF : Return Encoding.Unicode.GetString(bytes)
-                        Case &HA7, &HAF : Return Encoding.Default.GetString(bytes)
-                        Case Else : Return bytes
-                    End Select
+                    Return Encoding.Unicode.GetString(bytes)
                 Case Else
                     Throw New IOException("Unsupported parameter type 0x" & typeId.ToString("X2"))
             End Select

@@ -1,3 +1,5 @@
+' Stand-in for the maker's own symbolic-link library (namespace LansaVikSymLinkClass), a separate DLL that can't be
+' had here; MigrateUtility takes this file into its build.
 Imports System.Runtime.InteropServices
 
 Namespace Global.LansaVikSymLinkClass
