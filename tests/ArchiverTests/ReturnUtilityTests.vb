@@ -11,8 +11,13 @@ Public Class ReturnUtilityTests
         Microsoft.Win32.Registry.SetValue(AmvKey, "INSTLOC", instloc)
     End Sub
 
+    ''' <summary>The job's log so far, read without keeping the job from writing it.</summary>
     Private Function Log() As String
-        Return File.ReadAllText(Directory.GetFiles(instloc & "/Logs/Returns").Single)
+        Dim logs As String() = If(Directory.Exists(instloc & "/Logs/Returns"), Directory.GetFiles(instloc & "/Logs/Returns"), {})
+        If logs.Length = 0 Then Return ""
+        Using reader As New StreamReader(New FileStream(logs.Single, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+            Return reader.ReadToEnd
+        End Using
     End Function
 
     Private Function Run(migratetype As Integer, Optional configure As Action(Of ReturnClass) = Nothing) As ReturnClass
@@ -34,7 +39,7 @@ Public Class ReturnUtilityTests
                         jobs.SelectedIndex = jobs.Items.Cast(Of DataRowView).ToList.FindIndex(Function(r) CStr(r("Job_Name")) = job)
                         CType(form.Controls("btn_start"), Button).PerformClick()
                     End Sub)
-        WaitFor(Function() Directory.Exists(instloc & "/Logs/Returns") AndAlso Directory.GetFiles(instloc & "/Logs/Returns").Any(Function(f) File.ReadAllText(f).Contains("Job Complete")))
+        WaitFor(Function() Log().Contains("Job Complete"))
         form.Invoke(Sub() form.Close())
 
         Assert.Equal("a", File.ReadAllText(live & "/a.txt"))
