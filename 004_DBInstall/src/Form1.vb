@@ -29,19 +29,19 @@ Public Class Form1
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-TW") Then
             'Chinese (Traditional)_Taiwan 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-ST") Then
             'Chinese (Traditional)_United States 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-MO") Then
             'Chinese (Traditional)_Macao SAR
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-HK") Then
             'Chinese (Traditional)_Hong Kong (SAR of China) 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-CN") Then
             'Chinese (Simplified)_People’s Republic of China

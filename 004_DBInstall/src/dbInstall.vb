@@ -31,19 +31,19 @@ Public Class dbInstall
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-TW") Then
             'Chinese (Traditional)_Taiwan 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-ST") Then
             'Chinese (Traditional)_United States 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-MO") Then
             'Chinese (Traditional)_Macao SAR
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-HK") Then
             'Chinese (Traditional)_Hong Kong (SAR of China) 
-            thiscult = "zh-Hans"
+            thiscult = "zh-Hant"
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         ElseIf cultstr.Equals("zh-CN") Then
             'Chinese (Simplified)_People’s Republic of China
@@ -55,7 +55,7 @@ Public Class dbInstall
             resmgr = New System.Resources.ResourceManager("DBInstall.Resource_" & thiscult, System.Reflection.Assembly.GetExecutingAssembly())
         End If
 
-        Dim strConn As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "DBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3;Integrated Security=True;Encrypt=False;TrustServerCertificate=True")
+        Dim strConn As String = If(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "DBCONSTRING", Nothing), "Data Source=.\SQLExpress;Initial Catalog=AMDBv3;Integrated Security=True;Encrypt=False;TrustServerCertificate=True")
         Dim strInstLoc As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "INSTLOC", "NotInstalled")
         strConn = strConn.Replace("Catalog=AMDBv3", "Catalog=Master")
         status = resmgr.GetString("String6")
@@ -129,7 +129,9 @@ Public Class dbInstall
                     Progress = 6
                     Try
                         accountName = (New SecurityIdentifier("S-1-5-32-545")).Translate(GetType(NTAccount)).ToString
-                        dbCommand.CommandText = "sp_addsrvrolemember N'" & accountName.Replace("'", "''") & "', N'sysadmin'"
+                        dbCommand.CommandText = "USE [AMDBv3]; CREATE USER [" & accountName.Replace("]", "]]") & "] FOR LOGIN [" & accountName.Replace("]", "]]") & "]; EXEC sp_addrolemember N'db_datareader', @member; EXEC sp_addrolemember N'db_datawriter', @member"
+                        dbCommand.Parameters.Clear()
+                        dbCommand.Parameters.AddWithValue("@member", accountName)
                         dbCommand.ExecuteNonQuery()
                     Catch ex As Exception
                     End Try
@@ -143,7 +145,9 @@ Public Class dbInstall
                     Progress = 8
                     Try
                         accountName = (New SecurityIdentifier("S-1-5-11")).Translate(GetType(NTAccount)).ToString
-                        dbCommand.CommandText = "sp_addsrvrolemember N'" & accountName.Replace("'", "''") & "', N'sysadmin'"
+                        dbCommand.CommandText = "USE [AMDBv3]; CREATE USER [" & accountName.Replace("]", "]]") & "] FOR LOGIN [" & accountName.Replace("]", "]]") & "]; EXEC sp_addrolemember N'db_datareader', @member; EXEC sp_addrolemember N'db_datawriter', @member"
+                        dbCommand.Parameters.Clear()
+                        dbCommand.Parameters.AddWithValue("@member", accountName)
                         dbCommand.ExecuteNonQuery()
                     Catch ex As Exception
                     End Try

@@ -1,7 +1,8 @@
 ' Stand-in for the local SQL Server Express instance: its catalog. master holds sys.databases (the attached
 ' databases and their data files), sys.server_principals (logins) and sys.server_role_members, and is kept
 ' in master.xml so that both survive a restart. Each attached database is a DataSet whose data file is the
-' DataSet's XML with its schema; it holds the user tables plus sys.schemas and sys.database_principals.
+' DataSet's XML with its schema; it holds the user tables plus sys.schemas, sys.database_principals and
+' sys.database_role_members.
 Public Class SqlError
     Inherits Exception
     Public ReadOnly Number As Integer
@@ -157,5 +158,22 @@ Public Class Catalog
         Next
         members.Rows.Add(role, CStr(LoginRow(login)("name")))
         SaveMaster()
+    End Sub
+
+    Friend Sub CreateUser(database As String, user As String, login As String)
+        If LoginRow(login) Is Nothing Then Throw New SqlError(15007, "'" & login & "' is not a valid login or you do not have permission.")
+        Dim users As DataTable = Table(database, "sys.database_principals", "sys.database_principals")
+        If users.Select().Any(Function(row) CStr(row("name")).Equals(user, StringComparison.OrdinalIgnoreCase)) Then Throw New SqlError(15023, "User, group, or role '" & user & "' already exists in the current database.")
+        users.Rows.Add(user)
+        Save(users)
+    End Sub
+
+    Friend Sub AddDatabaseRoleMember(database As String, role As String, member As String)
+        Dim users As DataTable = Table(database, "sys.database_principals", "sys.database_principals")
+        If Not users.Select().Any(Function(row) CStr(row("name")).Equals(member, StringComparison.OrdinalIgnoreCase)) Then Throw New SqlError(15410, "User or role '" & member & "' does not exist in this database.")
+        Dim members As DataTable = Table(database, "sys.database_role_members", "sys.database_role_members")
+        If members.Select().Any(Function(row) CStr(row("role_name")).Equals(role, StringComparison.OrdinalIgnoreCase) AndAlso CStr(row("member_name")).Equals(member, StringComparison.OrdinalIgnoreCase)) Then Return
+        members.Rows.Add(role, member)
+        Save(members)
     End Sub
 End Class

@@ -1,8 +1,8 @@
 ' Stand-in for the local SQL Server Express instance: one T-SQL batch, parsed and then run against the
 ' Catalog. It knows the statements that the programs and their typed table adapters send: SELECT, INSERT,
 ' UPDATE, DELETE, IF EXISTS (...) ..., EXEC of sp_attach_db / sp_detach_db /
-' sp_addsrvrolemember, CREATE LOGIN ... FROM WINDOWS, ALTER DATABASE ... SET SINGLE_USER,
-' DROP SCHEMA and DROP USER.
+' sp_addsrvrolemember / sp_addrolemember, USE, CREATE LOGIN ... FROM WINDOWS, CREATE USER ... FOR LOGIN,
+' ALTER DATABASE ... SET SINGLE_USER, DROP SCHEMA and DROP USER.
 Friend Class SqlBatch
     Private Class Token
         Public Kind As Char ' w word, i quoted identifier, s string, n number, v @variable, o operator
@@ -142,7 +142,8 @@ Friend Class SqlBatch
         If Accept("DELETE") Then Return ParseDelete()
         If Accept("IF") Then Return ParseIf()
         If Accept("EXEC") OrElse Accept("EXECUTE") Then Return ParseExec()
-        If Accept("CREATE") Then Return ParseCreateLogin()
+        If Accept("USE") Then Return ParseUse()
+        If Accept("CREATE") Then Return If(Accept("USER"), ParseCreateUser(), ParseCreateLogin())
         If Accept("ALTER") Then Return ParseAlterDatabase()
         If Accept("DROP") Then Return ParseDrop()
         If pos = 0 AndAlso Peek().Kind = "w"c Then Return ParseExec() ' a batch that starts with a procedure's name
@@ -335,6 +336,8 @@ Friend Class SqlBatch
                            catalog.Detach(argument(0, "@dbname"))
                        Case "sp_addsrvrolemember"
                            catalog.AddRoleMember(argument(0, "@loginame"), argument(1, "@rolename"))
+                       Case "sp_addrolemember"
+                           catalog.AddDatabaseRoleMember(session.Database, argument(0, "@rolename"), argument(1, "@membername"))
                        Case Else
                            Throw New SqlError(2812, "Could not find stored procedure '" & procedure & "'.")
                    End Select
@@ -355,6 +358,27 @@ Friend Class SqlBatch
         End If
         Return Function()
                    catalog.CreateLogin(login, defaultDatabase)
+                   Return New StatementResult
+               End Function
+    End Function
+
+    Private Function ParseUse() As Func(Of StatementResult)
+        Dim database As String = Name()
+        Return Function()
+                   Dim found As String = catalog.DatabaseName(database)
+                   If found Is Nothing Then Throw New SqlError(911, "Database '" & database & "' does not exist. Make sure that the name is entered correctly.")
+                   session.Database = found
+                   Return New StatementResult
+               End Function
+    End Function
+
+    Private Function ParseCreateUser() As Func(Of StatementResult)
+        Dim user As String = Name()
+        Expect("FOR")
+        Expect("LOGIN")
+        Dim login As String = Name()
+        Return Function()
+                   catalog.CreateUser(session.Database, user, login)
                    Return New StatementResult
                End Function
     End Function

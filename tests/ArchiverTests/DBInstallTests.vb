@@ -7,7 +7,9 @@ Public Class DBInstallTests
         RunForm(form)
 
         Assert.True(Attached("AMDBv3") AndAlso Attached("AMDBv3REPORTING"))
-        Assert.Equal(3, Query("SELECT member_name FROM sys.server_role_members WHERE role_name = N'sysadmin'", "master").Rows.Count)
+        Assert.Equal(3, Query("SELECT name FROM sys.server_principals", "master").Rows.Count)
+        Assert.Equal({"BUILTIN\Administrators"}, Query("SELECT member_name FROM sys.server_role_members WHERE role_name = N'sysadmin'", "master").Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal(4, Query("SELECT member_name FROM sys.database_role_members", "AMDBv3").Rows.Count) ' Users and Authenticated Users read and write AMDBv3
         Assert.Equal(0, Query("SELECT * FROM JOBS_SCHEDULED", "AMDBv3").Rows.Count)
 
         Dim again As New DBInstall.Form1
