@@ -24,13 +24,13 @@ Public Class dbuninstall
         ElseIf CurrLang.Equals("zh-CHS") Then
             resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
         ElseIf CurrLang.Equals("zh-TW") Then
-            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
+            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         ElseIf CurrLang.Equals("zh-ST") Then
-            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
+            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         ElseIf CurrLang.Equals("zh-MO") Then
-            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
+            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         ElseIf CurrLang.Equals("zh-HK") Then
-            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
+            resmgr = New ResourceManager("DBUninstall.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         ElseIf CurrLang.Equals("zh-CN") Then
             resmgr = New ResourceManager("DBUninstall.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
         Else
@@ -73,23 +73,24 @@ Public Class dbuninstall
                 dbconn.Close()
                 Progress = 8
                 status = "Completed"
-                running = False
                 Progress = 9
 
                 ' The reporting database is handled only after the main one succeeds; any
                 ' exception above skips it.
                 constring = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "REPORTDBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3REPORTING;Integrated Security=True;Encrypt=False;TrustServerCertificate=True"))
                 Progress = 10
-                dbconn = New SqlConnection(constring)
-                myComm = New SqlCommand("IF  EXISTS (SELECT * FROM sys.schemas WHERE name = N'BUILTIN\Users') DROP SCHEMA [BUILTIN\Users]", dbconn)
-                dbconn.Open()
-                Progress = 11
-                myComm.ExecuteNonQuery()
-                Progress = 12
-                myComm2 = New SqlCommand("IF  EXISTS (SELECT * FROM sys.database_principals WHERE name = N'BUILTIN\Users') DROP USER [BUILTIN\Users]", dbconn)
-                myComm2.ExecuteNonQuery()
-                Progress = 13
-                dbconn.Close()
+                If constring.ToLower.Contains(".\sqlexpress") Then
+                    dbconn = New SqlConnection(constring)
+                    myComm = New SqlCommand("IF  EXISTS (SELECT * FROM sys.schemas WHERE name = N'BUILTIN\Users') DROP SCHEMA [BUILTIN\Users]", dbconn)
+                    dbconn.Open()
+                    Progress = 11
+                    myComm.ExecuteNonQuery()
+                    Progress = 12
+                    myComm2 = New SqlCommand("IF  EXISTS (SELECT * FROM sys.database_principals WHERE name = N'BUILTIN\Users') DROP USER [BUILTIN\Users]", dbconn)
+                    myComm2.ExecuteNonQuery()
+                    Progress = 13
+                    dbconn.Close()
+                End If
                 dbconn.ConnectionString = "Data Source=.\SQLEXPRESS;Initial Catalog=Master;Integrated Security=True;Encrypt=False;TrustServerCertificate=True"
                 myComm3 = New SqlCommand("IF  EXISTS (SELECT name FROM sys.databases WHERE name = N'AMDBv3REPORTING') ALTER DATABASE AMDBV3REPORTING SET SINGLE_USER WITH ROLLBACK IMMEDIATE", dbconn)
                 Progress = 14
@@ -104,6 +105,8 @@ Public Class dbuninstall
                 status = "Completed"
                 running = False
                 Progress = 18
+            Else
+                running = False
             End If
         Catch ex As Exception
             ' Any failure stops the remaining steps and shows the localized error with the
