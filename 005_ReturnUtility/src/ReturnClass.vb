@@ -68,21 +68,21 @@ Public Class ReturnClass
         IOUtilityObj = New IOFunctions
 
         Dim currentculture As String = CultureInfo.CurrentCulture.ToString 'What's the current Culture.
-        ' The culture name is matched exactly and case-sensitively. Only zh-CHT selects the
-        ' Traditional set; the other listed zh names use the Simplified set, and every other
-        ' culture uses en-GB.
+        ' The culture name is matched exactly and case-sensitively. zh-CHT, zh-TW, zh-ST, zh-MO
+        ' and zh-HK select the Traditional set; zh-CHS and zh-CN use the Simplified set, and
+        ' every other culture uses en-GB.
         If currentculture.Equals("zh-CHT") Then
             resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-CHS") Then
             resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-TW") Then
-            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
+            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-ST") Then
-            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
+            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-MO") Then
-            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
+            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-HK") Then
-            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
+            resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         ElseIf currentculture.Equals("zh-CN") Then
             resmgr = New ResourceManager("ReturnUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly) 'Load in a resource manager object.
         Else
@@ -112,8 +112,8 @@ Public Class ReturnClass
         startlog()
 
         Dim counter As Integer = 0
-        ' An empty StartFolder returns every pair. Otherwise only pairs whose archive root is a
-        ' case-insensitive prefix of StartFolder are used.
+        ' An empty StartFolder returns every pair. Otherwise only pairs whose archive root is
+        ' StartFolder or one of its parent folders, compared case-insensitively, are used.
         If StartFolder.Equals("") Then
             While counter < archivefolders.Length
                 new_folder(archivefolders(counter), livefolders(counter))
@@ -122,7 +122,7 @@ Public Class ReturnClass
         Else
             Dim posmatches As Int16 = 0
             While counter < archivefolders.Length
-                If StartFolder.ToLower.IndexOf(archivefolders(counter).ToLower) = 0 Then
+                If (StartFolder.ToLower & Path.DirectorySeparatorChar).IndexOf(archivefolders(counter).ToLower.TrimEnd(Path.DirectorySeparatorChar) & Path.DirectorySeparatorChar) = 0 Then
                     posmatches = posmatches + 1
                     ' Example: archive "D:\Arch", live "E:\Live" and StartFolder "D:\Arch\Sales"
                     ' give new_folder("d:\arch\sales", "e:\live\sales"). Both paths are passed
@@ -273,8 +273,8 @@ Public Class ReturnClass
                 questionvalid = False
             End Try
 
-            ' returnlnk is declared once for the whole loop and is not reset per file. In mode 4
-            ' each branch that completes sets it before it is read at the return test.
+            ' returnlnk is declared once for the whole loop. Mode 4 resets it for each file, so a
+            ' branch that fails leaves it False at the return test.
             Dim returnlnk As Boolean = False
             If questionvalid.Equals(True) Then
                 Dim filevalid As Boolean = False
@@ -514,8 +514,6 @@ Public Class ReturnClass
                                         End If
 
                                     Case 3
-                                        writelog("Returning File: " & archivefile)
-                                        ReturnedCount += 1
                                         destination_file_name = livefolder & "\" & Path.GetFileName(archivefile)
                                         ' A shortcut named after the file plus ".lnk" next to the
                                         ' destination marks a file that was moved out. Example:
@@ -525,6 +523,8 @@ Public Class ReturnClass
                                         ' With it True, only files that have that shortcut are
                                         ' returned.
                                         If returnlnk.Equals(True) Or (ReturnIfLinkExists.Equals(False) And returnlnk.Equals(False)) Then
+                                            writelog("Returning File: " & archivefile)
+                                            ReturnedCount += 1
                                             If IOUtilityObj.FileExists(destination_file_name, LongPathEnabled, MaxPathLength) Then
                                                 archivefileinfo = IOUtilityObj.GetFileInfo(archivefile, LongPathEnabled, MaxPathLength)
                                                 livefileinfo = IOUtilityObj.GetFileInfo(destination_file_name, LongPathEnabled, MaxPathLength)
@@ -636,8 +636,7 @@ Public Class ReturnClass
 
                                     Case 4
 
-                                        writelog("Returning File: " & archivefile)
-                                        ReturnedCount += 1
+                                        returnlnk = False
                                         destination_file_name = livefolder & "\" & Path.GetFileName(archivefile)
                                         If IOUtilityObj.FileExists(destination_file_name, LongPathEnabled, MaxPathLength) Then
                                             ' A live file with the ReparsePoint bit set is treated
@@ -662,9 +661,9 @@ Public Class ReturnClass
                                             Else
                                                 Try
                                                     archivefileinfo = IOUtilityObj.GetFileInfo(archivefile, LongPathEnabled, MaxPathLength)
-                                                    ' If this read fails the error is logged, but
-                                                    ' returnlnk keeps whatever value it already had and
-                                                    ' the return below still runs.
+                                                    ' If this read fails the error is logged and
+                                                    ' returnlnk stays False, so the return below runs
+                                                    ' only when ReturnIfLinkExists is False.
                                                     Dim filesddl As String = archivefileinfo.GetAccessControl(System.Security.AccessControl.AccessControlSections.All).GetSecurityDescriptorSddlForm(System.Security.AccessControl.AccessControlSections.All)
                                                     livefileinfo = Nothing
                                                     returnlnk = False
@@ -689,6 +688,8 @@ Public Class ReturnClass
                                         ' every file is returned. When it is True, only files
                                         ' whose live copy was a reparse point are returned.
                                         If returnlnk.Equals(True) Or (returnlnk.Equals(False) And ReturnIfLinkExists.Equals(False)) Then
+                                            writelog("Returning File: " & archivefile)
+                                            ReturnedCount += 1
                                             ' After a stub was deleted this is False, so the
                                             ' archive file is copied under its original name
                                             ' rather than an alternate one.

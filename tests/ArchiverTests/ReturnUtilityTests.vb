@@ -74,6 +74,16 @@ Public Class ReturnUtilityTests
         Run(0, Sub(j) j.StartFolder = root & "/elsewhere")
         closer.Wait()
         Assert.True(File.Exists(archive & "/q2/b.txt"))
+
+        ' A sibling archive folder whose name begins with this one's belongs to its own pair only.
+        WriteFile(archive & "-old/q3/c.txt", "c")
+        Run(0, Sub(j)
+                   j.archivefolders = {archive, archive & "-old"}
+                   j.livefolders = {live, root & "/live/accounts"}
+                   j.StartFolder = archive & "-old/q3"
+               End Sub)
+        Assert.True(File.Exists(root & "/live/accounts/q3/c.txt"))
+        Assert.False(Directory.Exists(live & "-old"))
     End Sub
 
     <Fact>
