@@ -51,10 +51,10 @@ Public Class MigrateClass
         Dim CurrCultureCode = System.Globalization.CultureInfo.CurrentCulture.ToString
         If CurrCultureCode.Equals("zh-CHT") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         If CurrCultureCode.Equals("zh-CHS") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
-        If CurrCultureCode.Equals("zh-TW") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
-        If CurrCultureCode.Equals("zh-ST") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
-        If CurrCultureCode.Equals("zh-MO") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
-        If CurrCultureCode.Equals("zh-HK") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
+        If CurrCultureCode.Equals("zh-TW") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
+        If CurrCultureCode.Equals("zh-ST") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
+        If CurrCultureCode.Equals("zh-MO") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
+        If CurrCultureCode.Equals("zh-HK") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hant", System.Reflection.Assembly.GetExecutingAssembly)
         If CurrCultureCode.Equals("zh-CN") Then resmgr = New ResourceManager("MigrateUtility.Resource_zh-Hans", System.Reflection.Assembly.GetExecutingAssembly)
         If CurrCultureCode.Equals("zh-CHS") = False And CurrCultureCode.Equals("zh-CHT") = False And CurrCultureCode.Equals("zh-TW") = False And CurrCultureCode.Equals("zh-ST") = False And CurrCultureCode.Equals("zh-MO") = False And CurrCultureCode.Equals("zh-HK") = False And CurrCultureCode.Equals("zh-CN") = False Then resmgr = New ResourceManager("MigrateUtility.Resource_en-GB", System.Reflection.Assembly.GetExecutingAssembly)
 
@@ -220,6 +220,11 @@ Public Class MigrateClass
         Catch ex As PathTooLongException
             getfilestatus = False
             errorcount += 1
+            writelog(ex.Message)
+            If errorcount >= maxerrors Then
+                writelog("Terminating job, too many errors encountered - " & errorcount)
+                run = False
+            End If
         Catch ex As Exception
             getfilestatus = False
             errorcount += 1
@@ -362,6 +367,7 @@ Public Class MigrateClass
                         End If
                     Case 3 'Move as is and replace with shortcut on live system.
                         newfile = newarchivefolder & "\" & Path.GetFileName(file)
+                        filecopied = False
                         Try
                             If IOUtilityObj.DirectoryExists(Path.GetDirectoryName(newfile), LongPathEnabled, MaxPathLength) = False Then
                                 Create_Folder_StepByStep(Path.GetDirectoryName(newfile)) 'Create the folder in the format that was migrated. This assumes seeds have come across.
@@ -497,7 +503,7 @@ Public Class MigrateClass
                             IOUtilityObj.CopyFile(file, newfile, True, LongPathEnabled, MaxPathLength) 'Copy the file from the live location to its new destination
                             IOUtilityObj.SetFileAccessControl(newfile, IOUtilityObj.GetFileAccessControl(file, AccessControlSections.Access, LongPathEnabled, MaxPathLength), LongPathEnabled, MaxPathLength)
                             IOUtilityObj.DeleteFile(file, LongPathEnabled, MaxPathLength) 'Delete the file 
-                            create_symboliclink(newshortcut, newfile) 'Create the symbolic link on the live file system.
+                            If create_symboliclink(newshortcut, newfile).Equals(False) Then Throw New IOException("Cannot create Symlink for file = " & newshortcut) 'Create the symbolic link on the live file system.
                             CopyTimes_symboliclink(newfile, newshortcut, IOUtilityObj.GetFileInfo(newshortcut, LongPathEnabled, MaxPathLength)) 'Set the timestamps on the new symbolic link to match that of the file.
                         Catch ex As PathTooLongException
                             writelog("Warning - " & file)
@@ -523,6 +529,11 @@ Public Class MigrateClass
         Catch ex As PathTooLongException
             getdirectorystatus = False
             errorcount += 1
+            writelog(ex.Message)
+            If errorcount >= maxerrors Then
+                writelog("Terminating job, too many errors encountered - " & errorcount)
+                run = False
+            End If
         Catch ex As Exception
             getdirectorystatus = False
             errorcount += 1

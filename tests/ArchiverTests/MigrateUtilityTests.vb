@@ -19,11 +19,11 @@ Public Class MigrateUtilityTests
     End Function
 
     ''' <summary>Runs a MigrateClass for the job as the form sets it up, closing the result box that ends it.</summary>
-    Private Function Run(job As String, migratetype As Integer, resultTitle As String, Optional maxerrors As Integer = 30) As MigrateClass
+    Private Function Run(job As String, migratetype As Integer, resultTitle As String, Optional maxerrors As Integer = 30, Optional newarchiveroot As String = Nothing) As MigrateClass
         Dim form As New Form1
         ShowForm(form)
         Dim migrate As New MigrateClass With {.openedby = form, .jobname = job, .archivefolders = {oldroot & "/finance"}, .livefolders = {live},
-            .oldarchiveroot = oldroot, .newarchiveroot = newroot, .migratetype = migratetype, .archivetext = "Archived", .CopyPermissions = False, .maxerrors = maxerrors}
+            .oldarchiveroot = oldroot, .newarchiveroot = If(newarchiveroot, newroot), .migratetype = migratetype, .archivetext = "Archived", .CopyPermissions = False, .maxerrors = maxerrors}
         Dim closer As Task = Task.Run(Sub() CloseMessageBox(resultTitle))
         migrate.startjob()
         closer.Wait()
@@ -75,6 +75,22 @@ Public Class MigrateUtilityTests
         Assert.Equal(oldroot & "/finance", JobRow(job)("Job_Destinations"))
         Assert.True(File.Exists(oldroot & "/finance/q1/b.doc"))
         Assert.Contains("Terminating job, too many errors encountered", File.ReadAllText(instloc & "/Migratelog.html"))
+    End Sub
+
+    <Fact>
+    Public Sub AFileThatCannotReachTheNewRootKeepsItsLiveShortcut()
+        Dim deep As String = newroot ' deep enough that the folder fits the system's path limit and the file does not
+        Do While deep.Length < 3870
+            deep &= "/" & New String("d"c, 200)
+        Loop
+        Dim name As String = New String("f"c, 230) & ".txt"
+        WriteFile(oldroot & "/finance/long/" & name, "f")
+        Directory.CreateDirectory(live & "/long")
+        Call New Shortcut_Create().create_shortcut(live & "/long/" & name & ".lnk", oldroot & "/finance/long/" & name)
+        Dim job As String = AddJob(live, oldroot & "/finance", oldroot, 3)
+        Run(job, 3, "Migration Complete With Errors", newarchiveroot:=deep)
+        Assert.True(File.Exists(oldroot & "/finance/long/" & name))
+        Assert.Equal(oldroot & "/finance/long/" & name, New Shortcut_GetTarget().GetTarget(live & "/long/" & name & ".lnk"))
     End Sub
 
     <Fact>
