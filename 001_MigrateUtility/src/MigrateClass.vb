@@ -656,11 +656,11 @@ Public Class MigrateClass
 
                 If fixed.Equals(True) Or from_file_security.AreAccessRulesProtected.Equals(True) Then
                     Dim orig_access_rules As System.Security.AccessControl.AuthorizationRuleCollection = to_folder_info.GetAccessControl().GetAccessRules(True, True, GetType(System.Security.Principal.SecurityIdentifier))
-                    Dim deteteaccessrule As System.Security.AccessControl.AccessRule
+                    Dim deleteaccessrule As System.Security.AccessControl.AccessRule
 
-                    For Each deteteaccessrule In orig_access_rules
+                    For Each deleteaccessrule In orig_access_rules
                         Try
-                            to_file_security.RemoveAccessRule(deteteaccessrule)
+                            to_file_security.RemoveAccessRule(deleteaccessrule)
                         Catch ex As Exception
 
                         End Try

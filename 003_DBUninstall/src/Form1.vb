@@ -2,7 +2,7 @@ Public Class Form1
     Public uninstallobj As New dbuninstall
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dbtransactor As New Threading.Thread(AddressOf uninstallobj.startinstall)
+        Dim dbtransactor As New Threading.Thread(AddressOf uninstallobj.startuninstall)
         dbtransactor.Start()
         Timer1.Enabled = True
         Timer1.Start()

@@ -7,7 +7,7 @@ Imports System.Data.Common
 Imports System.Resources
 
 ''' <summary>
-''' Caller polls the public status, Progress and running fields while startinstall runs; Progress
+''' Caller polls the public status, Progress and running fields while startuninstall runs; Progress
 ''' counts 1 to 18 across both databases.
 ''' </summary>
 Public Class dbuninstall
@@ -15,7 +15,7 @@ Public Class dbuninstall
     Public Progress As Integer = 1
     Public running As Boolean = True
     Dim resmgr As ResourceManager
-    Sub startinstall()
+    Sub startuninstall()
         ' Culture names are matched exactly; any culture not listed falls back to the en-GB
         ' resources.
         Dim CurrLang As String = System.Globalization.CultureInfo.CurrentCulture().ToString
@@ -38,7 +38,7 @@ Public Class dbuninstall
         End If
         status = resmgr.GetString("String3")
         Try
-            Dim constring As String = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "DBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3;Integrated Security=True;Encrypt=False;TrustServerCertificate=True"))
+            Dim constring As String = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "DBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3;Integrated Security=True;Encrypt=False;TrustServerCertificate=True")
             ' Only connections to the local SQLExpress instance are touched, compared
             ' case-insensitively; any other server is skipped entirely.
             If constring.ToLower.Contains(".\sqlexpress") Then
@@ -77,7 +77,7 @@ Public Class dbuninstall
 
                 ' The reporting database is handled only after the main one succeeds; any
                 ' exception above skips it.
-                constring = CStr(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "REPORTDBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3REPORTING;Integrated Security=True;Encrypt=False;TrustServerCertificate=True"))
+                constring = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3", "REPORTDBCONSTRING", "Data Source=.\SQLExpress;Initial Catalog=AMDBv3REPORTING;Integrated Security=True;Encrypt=False;TrustServerCertificate=True")
                 Progress = 10
                 If constring.ToLower.Contains(".\sqlexpress") Then
                     dbconn = New SqlConnection(constring)

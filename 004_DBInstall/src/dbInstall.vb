@@ -73,7 +73,7 @@ Public Class dbInstall
             'Did connect to SQL instance?
             If SourceIsValid.Equals(False) Then
                 'No, Was it SQLEXPRESS?
-                If Strconn.ToLower.Contains(".\sqlexpress") Then
+                If strConn.ToLower.Contains(".\sqlexpress") Then
                     MessageBox.Show("An attempt to connect to the local SQL Express instance failed (Instance = .\SQLEXPRESS ). Please ensure SQL Express is installed then run 'DBInstall.exe' from the ArchiverFS program folder.", "SQL Express Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Else
                     MessageBox.Show("An attempt to connect to the SQL instance specified in the 'HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3\DBCONSTRING' registry entry failed. Once the SQL instance is available please run 'DBInstall.exe' from the ArchiverFS program folder.", "SQL Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -92,7 +92,7 @@ Public Class dbInstall
                 Catch ex As Exception
                     DestinationIsValid = False
                 End Try
-                If DestinationIsValid.Equals(False) And Strconn.ToLower.Contains(".\sqlexpress") Then
+                If DestinationIsValid.Equals(False) And strConn.ToLower.Contains(".\sqlexpress") Then
                     'Attempt to connect to AmDB didn't work, must be a new instal on a DB that's attached but dTch, and is SQLEXPRESS
                     Progress = 2
                     'Company DB doesn't exist, so attempt attach now.
@@ -153,7 +153,7 @@ Public Class dbInstall
                     End Try
                     Progress = 9
                     dbConnection.Close()
-                ElseIf DestinationIsValid.Equals(False) And Not Strconn.ToLower.Contains(".\sqlexpress") Then
+                ElseIf DestinationIsValid.Equals(False) And Not strConn.ToLower.Contains(".\sqlexpress") Then
                     MessageBox.Show("An attempt to connect to the configuration DB specified in the 'HKEY_LOCAL_MACHINE\Software\LansaVik\AMV3\DBCONSTRING' registry entry failed. Once the DB is available please run 'DBInstall.exe' from the ArchiverFS program folder.", "SQL Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
                 DestinationIsValid = False

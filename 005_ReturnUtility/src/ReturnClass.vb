@@ -99,7 +99,6 @@ Public Class ReturnClass
         ReturnedCount = 0
 
         Dim datestring As String = Date.Now.ToString
-        datestring = Date.Now.ToString
         ' The culture date string holds ':' and usually '/', which are not allowed in file names.
         ' Example: "dd/MM/yyyy HH:mm:ss" becomes "dd-MM-yyyy HH-mm-ss". Two runs in the same
         ' second share a log name and the second overwrites the first.
@@ -225,7 +224,7 @@ Public Class ReturnClass
     ''' folder if it ends up empty.
     ''' </summary>
     Private Sub new_folder(ByVal archivefolder As String, ByVal livefolder As String)
-        Dim questionvalid As Boolean = False
+        Dim filelistvalid As Boolean = False
         Dim archivefileinfo As FileInfo, livefileinfo As FileInfo, lnkfileinfo As FileInfo
         Dim archive_file_list() As String, archivefolder_dir_list() As String
         Dim counter As Integer, destination_file_name As String = ""
@@ -251,7 +250,7 @@ Public Class ReturnClass
             filterstring = filterfolder & "\"
             ' The match must start at index 0 and ignores case, so filterfolder has to be a full
             ' path in the same form as the archive folders.
-            counter = (archivefolder & "\").ToString.ToLower.IndexOf(filterstring.ToLower.ToLower)
+            counter = (archivefolder & "\").ToLower.IndexOf(filterstring.ToLower)
             If counter.Equals(0) Then
                 foldervalid = True
             End If
@@ -266,17 +265,17 @@ Public Class ReturnClass
             ' Subfolders and the deletion check below still run.
             Try
                 archive_file_list = IOUtilityObj.GetFiles(archivefolder, LongPathEnabled, MaxPathLength)
-                questionvalid = True
+                filelistvalid = True
             Catch pathex As PathTooLongException
-                questionvalid = False
+                filelistvalid = False
             Catch ex As Exception
-                questionvalid = False
+                filelistvalid = False
             End Try
 
             ' returnlnk is declared once for the whole loop. Mode 4 resets it for each file, so a
             ' branch that fails leaves it False at the return test.
             Dim returnlnk As Boolean = False
-            If questionvalid.Equals(True) Then
+            If filelistvalid.Equals(True) Then
                 Dim filevalid As Boolean = False
                 For Each archivefile As String In archive_file_list
 
@@ -802,15 +801,15 @@ Public Class ReturnClass
             ' Files are listed again after processing. Any file that failed is still here and
             ' keeps the folder.
             archive_file_list = IOUtilityObj.GetFiles(archivefolder, LongPathEnabled, MaxPathLength)
-            questionvalid = True
+            filelistvalid = True
         Catch pathex As PathTooLongException
-            questionvalid = False
+            filelistvalid = False
         Catch ex As Exception
-            questionvalid = False
+            filelistvalid = False
         End Try
         ' The folder is deleted only when both listings succeeded and both are empty. This
         ' includes the root folders in archivefolders. A failed delete is ignored and not counted.
-        If questionvalid.Equals(True) And subdirvalid.Equals(True) Then
+        If filelistvalid.Equals(True) And subdirvalid.Equals(True) Then
             If archive_file_list.Length = 0 And archivefolder_dir_list.Length = 0 Then ' No Files and no folders in archive folder, remove it. 
                 Try
                     IOUtilityObj.DeleteDirectory(archivefolder, True, LongPathEnabled, MaxPathLength)

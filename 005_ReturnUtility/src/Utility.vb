@@ -245,28 +245,22 @@ Public Class IOFunctions
         System.IO.File.SetCreationTime(target, CreationTime)
     End Sub
 
-    ''' <summary>
-    ''' The CreationTime argument is written as the last-write time.
-    ''' </summary>
-    Public Overridable Sub SetFileLastWriteTime(target As String, CreationTime As System.DateTime, LongPath As Boolean, MaxPathIfLongPathDisabled As Integer)
+    Public Overridable Sub SetFileLastWriteTime(target As String, LastWriteTime As System.DateTime, LongPath As Boolean, MaxPathIfLongPathDisabled As Integer)
         If LongPath.Equals(True) And (target.Length > MaxPathIfLongPathDisabled) Then
             If target.IndexOf("\\?\UNC\").Equals(-1) Then
                 target = target.Replace("\\", "\\?\UNC\")
             End If
         End If
-        System.IO.File.SetLastWriteTime(target, CreationTime)
+        System.IO.File.SetLastWriteTime(target, LastWriteTime)
     End Sub
 
-    ''' <summary>
-    ''' The CreationTime argument is written as the last-access time.
-    ''' </summary>
-    Public Overridable Sub SetFileLastAccessTime(target As String, CreationTime As System.DateTime, LongPath As Boolean, MaxPathIfLongPathDisabled As Integer)
+    Public Overridable Sub SetFileLastAccessTime(target As String, LastAccessTime As System.DateTime, LongPath As Boolean, MaxPathIfLongPathDisabled As Integer)
         If LongPath.Equals(True) And (target.Length > MaxPathIfLongPathDisabled) Then
             If target.IndexOf("\\?\UNC\").Equals(-1) Then
                 target = target.Replace("\\", "\\?\UNC\")
             End If
         End If
-        System.IO.File.SetLastAccessTime(target, CreationTime)
+        System.IO.File.SetLastAccessTime(target, LastAccessTime)
     End Sub
 
     Public Overridable Function GetFileName(target As String, LongPath As Boolean, MaxPathIfLongPathDisabled As Integer) As String
