@@ -20,7 +20,7 @@ key=/etc/mono/registry/LocalMachine/software/lansavik/amv3
 if ! grep -qs 'name="INSTLOC"' "$key/values.xml"; then
   mkdir -p "$key"
   [ -f "$key/values.xml" ] || printf '<values>\n</values>\n' >"$key/values.xml"
-  sed -i "s|</values>|<value name=\"INSTLOC\"\ntype=\"string\">$root/004_DBInstall/src/$out</value>\n</values>|" "$key/values.xml"
+  sed -i "s|</values>|<value name=\"INSTLOC\"\ntype=\"string\">$root/DBInstall/$out</value>\n</values>|" "$key/values.xml"
 fi
 
 if [ -z "$DISPLAY" ]; then
@@ -33,10 +33,10 @@ if [ -z "$DISPLAY" ]; then
 fi
 
 case "$1" in
-  DBInstall) exe=004_DBInstall/src/$out/DBInstall.exe ;;
-  DBUninstall) exe=003_DBUninstall/src/$out/DBUninstall.exe ;;
-  MigrateUtility) exe=001_MigrateUtility/src/$out/MigrateUtility.exe ;;
-  ReturnUtility) exe=005_ReturnUtility/src/$out/ReturnUtility.exe ;;
+  DBInstall) exe=DBInstall/$out/DBInstall.exe ;;
+  DBUninstall) exe=DBUninstall/$out/DBUninstall.exe ;;
+  MigrateUtility) exe=MigrateUtility/$out/MigrateUtility.exe ;;
+  ReturnUtility) exe=ReturnUtility/$out/ReturnUtility.exe ;;
   *) echo "usage: $0 DBInstall|DBUninstall|MigrateUtility|ReturnUtility|SqlServer" >&2; exit 2 ;;
 esac
 exec mono "$root/$exe"
